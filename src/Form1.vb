@@ -156,8 +156,13 @@ Public Class Form1
             AddNewItem.Enabled = True
             data.Remove(ShowList.SelectedItem)
             UpdateList()
+            If data.Count = 0 Then
+                SetAttr("..\sqsrol.rbr", vbNormal)
+                data.Save("..\sqsrol.rbr")
+                SetAttr("..\sqsrol.rbr", vbHidden)
+            End If
             ShowList.SelectedIndex = 0
-            saving()
+            enterkey()
         Catch ex As Exception
             clearfields()
         End Try
