@@ -47,7 +47,12 @@ Public Class Form1
                 addingtolist()
                 ShowList.SelectedIndex = 0
             End If
+        Catch ex As ArgumentOutOfRangeException
+            '## the data file holds no entry: nothing to select
         Catch ex As Exception
+            '## the data file can't be read: stop before a save overwrites it
+            MsgBox("Something went wrong during the loading" + Chr(13) + "process :" + ex.Message)
+            Me.Close()
         End Try
     End Sub
 
@@ -135,7 +140,7 @@ Public Class Form1
         Try
             Process.Start(txtfourth.Text, "blank")
         Catch ex As Exception
-
+            MsgBox("The url could not be opened :" + Chr(13) + ex.Message)
         End Try
     End Sub
 
@@ -315,7 +320,11 @@ Public Class Form1
     End Sub
 
     Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click
-        System.Diagnostics.Process.Start("easynote.chm")
+        Try
+            System.Diagnostics.Process.Start("easynote.chm")
+        Catch ex As Exception
+            MsgBox("The help could not be opened :" + Chr(13) + ex.Message)
+        End Try
 
     End Sub
 

@@ -4,6 +4,8 @@
 <TestFixture()> _
 Public Class FormTests
     Private Const DataFile As String = "..\sqsrol.rbr"
+    Private WithEvents boxCloser As New Timer With {.Interval = 100}
+    Private boxes As Integer
 
     <SetUp()> _
     Public Sub SetUp()
@@ -12,10 +14,13 @@ Public Class FormTests
         Directory.CreateDirectory(dir)
         Environment.CurrentDirectory = dir
         My.Settings.Reset()
+        boxes = 0
+        boxCloser.Start()
     End Sub
 
     <TearDown()> _
     Public Sub TearDown()
+        boxCloser.Stop()
         My.Forms.Form1 = Nothing
         My.Settings.Reset()
     End Sub
@@ -27,6 +32,17 @@ Public Class FormTests
         My.Forms.Form1.Show()
         Return My.Forms.Form1
     End Function
+
+    Private Sub boxCloser_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles boxCloser.Tick
+        '## Close and count each message box the program shows
+        For Each box As Form In Application.OpenForms
+            If box.GetType().Name = "MessageBoxForm" Then
+                boxes += 1
+                box.Close()
+                Exit For
+            End If
+        Next
+    End Sub
 
     Private Sub Enter(ByVal box As TextBox)
         Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -73,6 +89,15 @@ Public Class FormTests
         Dim f As Form1 = Start()
         Assert.AreEqual(0, f.ShowList.Items.Count)
         Assert.AreEqual("", f.TxtFirst.Text)
+    End Sub
+
+    <Test()> _
+    Public Sub Start_WithUnreadableDataFile_SaysSoAndStopsBeforeAnySave()
+        File.WriteAllText(DataFile, "no list")
+        Dim f As Form1 = Start()
+        Assert.AreEqual(1, boxes)
+        Assert.IsFalse(f.Visible)
+        Assert.AreEqual("no list", File.ReadAllText(DataFile))
     End Sub
 
     <Test()> _
@@ -241,7 +266,11 @@ Public Class FormTests
     End Sub
 
     <Test()> _
-    Public Sub Help_FileStandsBesidePassExe()
+    Public Sub Help_FileStandsBesidePassExe_AndAFailedHandOffKeepsTheProgram()
+        Dim f As Form1 = Start()
+        f.HelpToolStripButton.PerformClick()
+        Assert.IsTrue(f.Visible)
+        Assert.AreEqual(1, boxes)
         Dim folder As String = Path.GetDirectoryName(GetType(Form1).Assembly.Location)
         Dim head(3) As Byte
         Using fs As New FileStream(Path.Combine(folder, "easynote.chm"), FileMode.Open, FileAccess.Read)
