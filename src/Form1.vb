@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form1
     Public data As New EasyData
-    Dim sd As New SingleData
+    Dim sd As SingleData
 
     Private Sub UpdateList()
         '## Update the EasyData into the Listbox
@@ -14,7 +14,7 @@ Public Class Form1
     End Sub
 
     Private Sub ShowList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShowList.SelectedIndexChanged
-        Dim selectedShow As New SingleData
+        Dim selectedShow As SingleData
         '## Show SingleData in textbox from selectedindex
         selectedShow = ShowList.SelectedItem
         Try
