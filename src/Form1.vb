@@ -185,7 +185,7 @@ Public Class Form1
     Sub crypt()
         'protect the password
         Dim m As Integer
-        Dim v As String
+        Dim v As Integer
         Try
             For m = 1 To Len(TxtSecond.Text)
                 If Asc(Mid(TxtSecond.Text, m, 1)) < 128 Then
@@ -201,7 +201,7 @@ Public Class Form1
     Sub crypt2()
         'protect the other line
         Dim m As Integer
-        Dim v As String
+        Dim v As Integer
         Try
             For m = 1 To Len(TxtThird.Text)
                 If Asc(Mid(TxtThird.Text, m, 1)) < 128 Then
@@ -216,7 +216,7 @@ Public Class Form1
     Sub crypt3()
         '3th crypting for the url
         Dim m As Integer
-        Dim v As String
+        Dim v As Integer
         Try
             For m = 1 To Len(txtfourth.Text)
                 If Asc(Mid(txtfourth.Text, m, 1)) < 128 Then
@@ -230,7 +230,7 @@ Public Class Form1
     Sub decrypt()
         'decrypt the password
         Dim m As Integer
-        Dim v As String
+        Dim v As Integer
         Try
             For m = 1 To Len(TxtSecond.Text)
                 If Asc(Mid(TxtSecond.Text, m, 1)) > 128 Then
@@ -244,7 +244,7 @@ Public Class Form1
     Sub decrypt2()
         'decrypt the second line
         Dim m As Integer
-        Dim v As String
+        Dim v As Integer
         Try
             For m = 1 To Len(TxtThird.Text)
                 If Asc(Mid(TxtThird.Text, m, 1)) > 128 Then
@@ -258,7 +258,7 @@ Public Class Form1
     Sub decrypt3()
         'decrypt the url
         Dim m As Integer
-        Dim v As String
+        Dim v As Integer
         Try
             For m = 1 To Len(txtfourth.Text)
                 If Asc(Mid(txtfourth.Text, m, 1)) > 128 Then
