@@ -51,7 +51,7 @@ Public Class Form1
             '## the data file holds no entry: nothing to select
         Catch ex As Exception
             '## the data file can't be read: stop before a save overwrites it
-            MsgBox("Something went wrong during the loading" + Chr(13) + "process :" + ex.Message)
+            MsgBox("Something went wrong during the loading" + ControlChars.Cr + "process :" + ex.Message)
             Me.Close()
         End Try
     End Sub
@@ -88,7 +88,7 @@ Public Class Form1
             data.Save("..\sqsrol.rbr")
             SetAttr("..\sqsrol.rbr", vbHidden)
         Catch ex As Exception
-            MsgBox("Something went wrong during the saving" + Chr(13) + "process :" + ex.Message)
+            MsgBox("Something went wrong during the saving" + ControlChars.Cr + "process :" + ex.Message)
         End Try
         ShowList.Enabled = True
         AddNewItem.Enabled = True
@@ -140,7 +140,7 @@ Public Class Form1
         Try
             Process.Start(txtfourth.Text, "blank")
         Catch ex As Exception
-            MsgBox("The url could not be opened :" + Chr(13) + ex.Message)
+            MsgBox("The url could not be opened :" + ControlChars.Cr + ex.Message)
         End Try
     End Sub
 
@@ -150,7 +150,7 @@ Public Class Form1
 
     Private Sub TxtSecond_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtSecond.Leave
         If TxtFirst.Text = "stofwolk" And TxtSecond.Text = "stofwolk" Then
-            MsgBox("This program is copyrighted © 2007-11 " + Chr(13) + " by Sam Sample (Belgium)" + Chr(13) + Chr(13) + "info@sample.example")
+            MsgBox("This program is copyrighted © 2007-11 " + ControlChars.Cr + " by Sam Sample (Belgium)" + ControlChars.Cr + ControlChars.Cr + "info@sample.example")
         End If
     End Sub
 
@@ -323,7 +323,7 @@ Public Class Form1
         Try
             System.Diagnostics.Process.Start("easynote.chm")
         Catch ex As Exception
-            MsgBox("The help could not be opened :" + Chr(13) + ex.Message)
+            MsgBox("The help could not be opened :" + ControlChars.Cr + ex.Message)
         End Try
 
     End Sub
