@@ -183,7 +183,7 @@ Public Class Form1
         Clipboard.SetText(TxtThird.Text)
     End Sub
     Sub crypt()
-        'protect the password
+        'protect the login
         Dim m As Integer
         Dim v As Integer
         Try
@@ -228,7 +228,7 @@ Public Class Form1
         End Try
     End Sub
     Sub decrypt()
-        'decrypt the password
+        'decrypt the login
         Dim m As Integer
         Dim v As Integer
         Try
@@ -242,7 +242,7 @@ Public Class Form1
         End Try
     End Sub
     Sub decrypt2()
-        'decrypt the second line
+        'decrypt the password
         Dim m As Integer
         Dim v As Integer
         Try
