@@ -1,4 +1,4 @@
-'## The jobs of the main window, driven through Form1 and the forms it opens, as the program joins them
+'## What the main window does, driven through Form1 and the forms it opens, as the program joins them
 <Assembly: Apartment(System.Threading.ApartmentState.STA)>
 
 <TestFixture()> _
