@@ -144,7 +144,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripLabel2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabel2.Click
+    Private Sub ToolStripLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabel2.Click
         about.Show()
     End Sub
 
